@@ -1,7 +1,6 @@
 Imports System.Data
-Imports System.IO
 
-' Records two members, looks one up, and saves the register as XML and reads it back.
+' Records two members, looks them up, and saves the register as XML and reads it back.
 Module Program
 
     Sub Main()
