@@ -22,7 +22,7 @@ Public Class MemberRegisterTests
         Return row
     End Function
 
-    ' J1 Record members
+    ' Record members
     <Fact>
     Public Sub RecordsMembersWithAllDetailsOrANewRow()
         Dim ds As New ChurchDataDataSet()
@@ -43,7 +43,7 @@ Public Class MemberRegisterTests
         Assert.Equal({"Ama Mensah", "Kofi Boateng"}, names)
     End Sub
 
-    ' J2 Find a member
+    ' Find a member
     <Fact>
     Public Sub FindsAMemberByID()
         Dim ds As New ChurchDataDataSet()
@@ -62,7 +62,7 @@ Public Class MemberRegisterTests
         Assert.Equal(1, ds.tbMEMBER.Count)
     End Sub
 
-    ' J3 Blank details
+    ' Blank details
     <Fact>
     Public Sub BlankDetailsAreMarkedAndRefuseToBeRead()
         Dim ds As New ChurchDataDataSet()
@@ -73,7 +73,7 @@ Public Class MemberRegisterTests
         Assert.Contains("'PHONE'", Assert.Throws(Of StrongTypingException)(Function() row.PHONE).Message)
     End Sub
 
-    ' J4 Edit and remove
+    ' Edit and remove
     <Fact>
     Public Sub EditAndRemoveRaiseTypedRowEvents()
         Dim ds As New ChurchDataDataSet()
@@ -97,7 +97,7 @@ Public Class MemberRegisterTests
         Assert.Equal(0, table.Count)
     End Sub
 
-    ' J5 Save and load as XML
+    ' Save and load as XML
     <Fact>
     Public Sub SavesAndLoadsTheRegisterAsXml()
         Dim ds As New ChurchDataDataSet()
@@ -139,7 +139,7 @@ Public Class MemberRegisterTests
                                    End Function)
     End Sub
 
-    ' J6 Schema for XML tools
+    ' Schema for XML tools
     <Fact>
     Public Sub TypedSchemasAreAddedToASchemaSetOnce()
         Dim xs As New XmlSchemaSet()
@@ -151,7 +151,7 @@ Public Class MemberRegisterTests
         Assert.Equal("http://tempuri.org/ChurchDataDataSet.xsd", CType(CType(type.Particle, XmlSchemaSequence).Items(0), XmlSchemaAny).Namespace)
     End Sub
 
-    ' J7 Copy and pass on
+    ' Copy and pass on
     <Fact>
     Public Sub CopiesAndClonesStayTyped()
         Dim ds As New ChurchDataDataSet()
